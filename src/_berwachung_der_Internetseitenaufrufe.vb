@@ -62,11 +62,11 @@ Public Class ÜberwachungDerInternetseitenaufrufe
             Dim URI As String = L_Domain.Text
             Dim Trenner As String = "?"
 
-            Dim keinFehler As Boolean = False
+            Dim ZeileÜbernommen As Boolean = False
             For Each Zeile As DataGridViewRow In DGV_Daten.Rows
                 ' "?" is used until the first row is kept, then "&", so "a=1", an empty row and
                 ' "b=2" give "page?a=1&b=2".
-                If keinFehler = True Then
+                If ZeileÜbernommen = True Then
                     Trenner = "&"
                 End If
                 Dim Parameter As String = Zeile.Cells("Parameter").Value.ToString
@@ -79,7 +79,7 @@ Public Class ÜberwachungDerInternetseitenaufrufe
                     InStr(Wert, "&") = 0 And
                     InStr(Wert, "=") = 0 Then
                     URI = URI & Trenner & Parameter & "=" & Wert
-                    keinFehler = True
+                    ZeileÜbernommen = True
                 End If
             Next
 
