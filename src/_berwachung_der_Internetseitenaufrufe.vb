@@ -111,14 +111,14 @@ Public Class ÜberwachungDerInternetseitenaufrufe
 
     Private Sub SeiteImBrowserÖffnen(URI As String)
 
-        Dim neu As New ProcessStartInfo
+        Dim Browserstart As New ProcessStartInfo
 
-        neu.FileName = My.Settings.BrowserURL
+        Browserstart.FileName = My.Settings.BrowserURL
         ' The address is wrapped in quotes after the private-mode argument, and inner quotes
         ' become %22, so it stays one browser argument.
-        neu.Arguments = My.Settings.PrivatParameter & " " & """" & URI.Replace("""", "%22") & """"
-        neu.UseShellExecute = True
-        Process.Start(neu)
+        Browserstart.Arguments = My.Settings.PrivatParameter & " " & """" & URI.Replace("""", "%22") & """"
+        Browserstart.UseShellExecute = True
+        Process.Start(Browserstart)
         Me.Close()
     End Sub
 
