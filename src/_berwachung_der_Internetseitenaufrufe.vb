@@ -13,7 +13,7 @@ Public Class ÜberwachungDerInternetseitenaufrufe
                 Application.Exit()
 
             Case 1
-                Dim URI_Anfang() As String = Split(My.Application.CommandLineArgs(0).ToString, "?")
+                Dim URI_Anfang() As String = Split(My.Application.CommandLineArgs(0), "?")
                 L_Domain.Text = URI_Anfang(0)
 
                 Dim NeueDataTable As New DataTable
